@@ -13,12 +13,12 @@ Public Class Main
     Private cARGB As Integer
 
     ''' <summary>
-    ''' Shows the shared colour dialog, then fills the arrow swatch and its hex box. The other six
-    ''' Pick handlers follow the same steps for their own swatch and box.
+    ''' Shows the shared colour dialog and, unless it is cancelled, fills the arrow swatch and its hex
+    ''' box. The other six Pick handlers follow the same steps for their own swatch and box.
     ''' </summary>
     Private Sub BtChooseColorArrow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtChooseColorArrow.Click
 
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cR = ColorDialog1.Color.R
         cG = ColorDialog1.Color.G
@@ -43,7 +43,7 @@ Public Class Main
     End Sub
 
     Private Sub BtChooseColorBase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtChooseColorBase.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cR = ColorDialog1.Color.R
         cG = ColorDialog1.Color.G
@@ -63,7 +63,7 @@ Public Class Main
     End Sub
 
     Private Sub BtChooseColorDarkShadow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtChooseColorDarkShadow.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cR = ColorDialog1.Color.R
         cG = ColorDialog1.Color.G
@@ -83,7 +83,7 @@ Public Class Main
     End Sub
 
     Private Sub BtChooseColorFace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtChooseColorFace.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cR = ColorDialog1.Color.R
         cG = ColorDialog1.Color.G
@@ -103,7 +103,7 @@ Public Class Main
     End Sub
 
     Private Sub BtChooseColorHighlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtChooseColorHighlight.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cR = ColorDialog1.Color.R
         cG = ColorDialog1.Color.G
@@ -123,7 +123,7 @@ Public Class Main
     End Sub
 
     Private Sub BtChooseColorShadow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtChooseColorShadow.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cR = ColorDialog1.Color.R
         cG = ColorDialog1.Color.G
@@ -143,7 +143,7 @@ Public Class Main
     End Sub
 
     Private Sub BtChooseColor3DLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtChooseColor3DLight.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cR = ColorDialog1.Color.R
         cG = ColorDialog1.Color.G

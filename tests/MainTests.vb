@@ -36,17 +36,25 @@ Public Class MainTests
             Tuple.Create(Window.BtChooseColorShadow, Window.TxtHexShadow, Window.ColShadow),
             Tuple.Create(Window.BtChooseColor3DLight, Window.TxtHex3DLight, Window.Col3DLight)}
         Dim picked = Color.FromArgb(10, 200, 5)
-        'Closes the colour dialog with its OK button once the dialog is open.
+        Dim rowsNow = Function() rows.Select(Function(r) r.Item2.Text & r.Item3.BackColor.ToArgb).ToArray()
+        Dim press = "OK"
+        'Closes the colour dialog with the button named by press once the dialog is open.
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
                                     Dim dialogs = Application.OpenForms.OfType(Of Form)().Where(Function(open) open IsNot Window)
-                                    Dim ok = dialogs.SelectMany(Function(open) open.Controls.OfType(Of Button)()).FirstOrDefault(Function(b) b.Text = "OK")
-                                    If ok IsNot Nothing Then ok.PerformClick()
+                                    Dim button = dialogs.SelectMany(Function(open) open.Controls.OfType(Of Button)()).FirstOrDefault(Function(b) b.Text = press)
+                                    If button IsNot Nothing Then button.PerformClick()
                                 End Sub
         closer.Start()
         For Each row In rows
-            Dim before = rows.Select(Function(r) r.Item2.Text & r.Item3.BackColor.ToArgb).ToArray()
+            Dim before = rowsNow()
+            'A cancelled dialog leaves every row as it was.
+            Window.ColorDialog1.Color = Color.Red
+            press = "Cancel"
+            row.Item1.PerformClick()
+            Assert.Equal(before, rowsNow())
             Window.ColorDialog1.Color = picked
+            press = "OK"
             row.Item1.PerformClick()
             Assert.Equal("0AC805", row.Item2.Text)
             Assert.Equal(picked.ToArgb, row.Item3.BackColor.ToArgb)
